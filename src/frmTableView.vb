@@ -1,0 +1,180 @@
+Public Class frmTableView
+
+
+    ''' <summary>
+    ''' Each search-type handler clears the text box so old criteria don't carry into the new
+    ''' search.
+    ''' </summary>
+    Private Sub rbZipCode_Click(sender As Object, e As EventArgs) Handles rbZipCode.Click
+        lblCaption.Text = "Enter a zipcode or part of a zipcode"
+        cboCTY.Visible = False
+        edSearch.Visible = True
+        lblState.Visible = False
+        cboState.Visible = False
+        edSearch.Text = ""
+    End Sub
+
+    Private Sub rbCity_Click(sender As Object, e As EventArgs) Handles rbCity.Click
+        lblCaption.Text = "Enter a City name or part of a city name"
+        cboCTY.Visible = False
+        edSearch.Visible = True
+        lblState.Visible = False
+        cboState.Visible = False
+        edSearch.Text = ""
+    End Sub
+
+    Private Sub rbName_Click(sender As Object, e As EventArgs) Handles rbName.Click
+        lblCaption.Text = "Enter a persons name or part of a persons name"
+        cboCTY.Visible = False
+        edSearch.Visible = True
+        lblState.Visible = False
+        cboState.Visible = False
+        edSearch.Text = ""
+    End Sub
+
+    Private Sub rbLastChange_Click(sender As Object, e As EventArgs) Handles rbLastChange.Click
+        lblCaption.Text = "Enter a start and end date (YYYY-MM-DD YYYY-MM-DD)"
+        cboCTY.Visible = False
+        edSearch.Visible = True
+        lblState.Visible = False
+        cboState.Visible = False
+        edSearch.Text = ""
+    End Sub
+
+    Private Sub rbPreviousCall_Click(sender As Object, e As EventArgs) Handles rbPreviousCall.Click
+        lblCaption.Text = "Enter a complete call sign"
+        cboCTY.Visible = False
+        edSearch.Visible = True
+        lblState.Visible = False
+        cboState.Visible = False
+        edSearch.Text = ""
+    End Sub
+
+    ''' <summary>
+    ''' Country swaps the text box for the drop-down.
+    ''' </summary>
+    Private Sub rbCountry_Click(sender As Object, e As EventArgs) Handles rbCountry.Click
+        lblCaption.Text = "'Select a country from the Drop Down"
+        cboCTY.Visible = True
+        edSearch.Visible = False
+        lblState.Visible = False
+        cboState.Visible = False
+        edSearch.Text = ""
+    End Sub
+
+    Private Sub frmTableView_Load(sender As Object, e As EventArgs) Handles Me.Load
+        FillCountry()
+        Me.BackColor = Form1.BackColor
+    End Sub
+    Private Sub FillCountry()
+        Dim qry As String = "select distinct(cntry) from tenmaster order by cntry"
+        Dim dt As DataTable = dbmaster.ExecuteQuery(qry)
+
+        ' The list is cleared first so that Refresh does not add the countries twice.
+        cboCTY.Items.Clear()
+        For Each dr As DataRow In dt.Rows
+            cboCTY.Items.Add(dr("cntry").ToString)
+        Next
+    End Sub
+    Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
+        DoSearch()
+    End Sub
+    Private Sub DoSearch()
+        Dim qry As String = ""
+        ' Single quotes are doubled so the typed text stays inside the quoted SQL literal built
+        ' below.
+        Dim srchstr As String = edSearch.Text.Replace("'", "''")
+        Dim parms As String()
+        If rbZipCode.Checked = True Then
+            If cbSK.Checked = True Then
+                ' Rows with status 2 are the ones the Silent Keys box leaves out. The trailing %
+                ' makes this a prefix match, so "123" finds "12345".
+                qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry from tenmaster where Zip like *** and status != 2".Replace("***", "'" & srchstr & "%'")
+            Else
+                qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry,Status from tenmaster where Zip like ***".Replace("***", "'" & srchstr & "%'")
+
+            End If
+        ElseIf rbPreviousCall.Checked Then
+            If cbSK.Checked = True Then
+                ' The parentheses make the status filter apply to all five PrevCall columns;
+                ' without them AND would bind only to PrevCall5. There is no wildcard, so the
+                ' whole call sign must match.
+                qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry,Status from tenmaster where (PrevCall1 like *** or PrevCall2 like *** or PrevCall3 like *** or PrevCall4 like *** or PrevCall5 like ***) and status != 2".Replace("***", "'" & srchstr & "'")
+            Else
+                qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry,Status from tenmaster where PrevCall1 like *** or PrevCall2 like *** or PrevCall3 like *** or PrevCall4 like *** or PrevCall5 like ***".Replace("***", "'" & srchstr & "'")
+            End If
+        ElseIf rbCity.Checked Then
+            If cbSK.Checked = True Then
+                qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry from tenmaster where City like *** and status != 2 order by state,city".Replace("***", "'" & srchstr & "%'")
+            Else
+                qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry,Status from tenmaster where City like *** order by state,city".Replace("***", "'" & srchstr & "%'")
+            End If
+
+        ElseIf rbName.Checked Then
+            If cbSK.Checked = True Then
+                ' The name is wrapped in % on both sides, so it matches anywhere in the name.
+                qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry from tenmaster where name like *** and status != 2 order by name".Replace("***", "'%" & srchstr & "%'")
+            Else
+                qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry,Status from tenmaster where name like *** order by name".Replace("***", "'%" & srchstr & "%'")
+            End If
+
+        ElseIf rbLastChange.Checked Then
+            parms = srchstr.Split(" "c)
+            ' LstChange is stored as MM-DD-YYYY, so it is rebuilt as YYYY-MM-DD before date()
+            ' compares it; for example "03-15-2021" becomes "2021-03-15". The input must be two
+            ' dates split by one space, and both ends are inclusive.
+            qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry,LstChange,Status from tenmaster where date(substr(LstChange, 7, 4)||'-'||substr(LstChange, 1,2)||'-'||substr(LstChange, 4,2)) >= Date(***) and date(substr(LstChange, 7, 4)||'-'||substr(LstChange, 1,2)||'-'||substr(LstChange, 4,2)) <= Date(&&&)".Replace("***", "'" & parms(0) & "'").Replace("&&&", "'" & parms(1) & "'")
+        ElseIf rbPrefix.Checked Then
+            If cbSK.Checked = True Then
+                qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry from tenmaster where callsign like *** and status != 2".Replace("***", "'" & srchstr & "%'")
+            Else
+                qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry from tenmaster where callsign like ***".Replace("***", "'" & srchstr & "%'")
+            End If
+
+        ElseIf rbCountry.Checked Then
+            If cbSK.Checked = True Then
+                ' The country comes from the drop-down, not the text box. The trailing % also
+                ' matches any country whose name starts with the selected one.
+                qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry from tenmaster where cntry like *** and status != 2".Replace("***", "'" & Replace(CStr(cboCTY.SelectedItem), "'", "''") & "%'")
+            Else
+                qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry from tenmaster where cntry like ***".Replace("***", "'" & Replace(CStr(cboCTY.SelectedItem), "'", "''") & "%'")
+            End If
+
+        Else
+
+            ' With no search type chosen, no query runs and the grid keeps its old rows.
+            Exit Sub
+        End If
+
+        Dim dt As DataTable = dbmaster.ExecuteQuery(qry)
+        ' Binding a new table replaces the grid's columns, which differ from one query to the
+        ' next.
+        dgv.DataSource = dt
+        lblRecords.Text = "Total Records: " & dt.Rows.Count.ToString
+
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        ' Refresh reloads only the country list, not the grid.
+        FillCountry()
+    End Sub
+
+    Private Sub btnExport_Click(sender As Object, e As EventArgs) Handles btnExport.Click
+        ExportCSV(dgv)
+    End Sub
+
+    Private Sub rbPrefix_Click(sender As Object, e As EventArgs) Handles rbPrefix.Click
+        lblCaption.Text = "Enter a Prefix"
+        cboCTY.Visible = False
+        edSearch.Visible = True
+        lblState.Visible = False
+        cboState.Visible = False
+        edSearch.Text = ""
+    End Sub
+
+
+End Class
