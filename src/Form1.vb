@@ -168,8 +168,18 @@ Public Class Form1
 
     End Sub
 
+    ''' <summary>
+    ''' Downloads the new installer the way FetchData downloads the data, starts it and closes the
+    ''' program so that the installer can replace it.
+    ''' </summary>
     Private Sub ProgramUpdate()
+        Dim strfile As String = "c:\users\public\documents\EvveNo\tenview.msi"
 
+        Dim frmdownload As New frmFileDownalod("https://www.clubroster.example/download/DM/tenview.msi", strfile)
+        frmdownload.ShowDialog(Me)
+
+        OpenDocument(strfile)
+        Me.Close()
     End Sub
 
     ''' <summary>
@@ -494,7 +504,7 @@ Public Class Form1
 
     Private Sub mnuReadme_Click(sender As Object, e As EventArgs) Handles mnuReadme.Click
 
-        Process.Start(ApplicationFolder & "EvveNoer.pdf")
+        OpenDocument(ApplicationFolder & "EvveNoer.pdf")
 
     End Sub
 
@@ -769,11 +779,16 @@ Public Class Form1
 
     End Sub
 
+    Private Sub btnNoeDelete_Click(sender As Object, e As EventArgs) Handles btnNoeDelete.Click
+        dbnotes.ExecuteNonQuery("delete from usernotes where ten=?", edBrabeZa.Text)
+        Memo1.Text = ""
+    End Sub
+
     Private Sub mnuQRZ_Click(sender As Object, e As EventArgs) Handles mnuQRZ.Click
 
         If Not edCallsign.Text = "" Then
             Dim strUrl As String = "http://www.qrz.com/db/" & edCallsign.Text
-            Process.Start(strUrl)
+            OpenDocument(strUrl)
         End If
 
     End Sub
@@ -823,9 +838,11 @@ Public Class Form1
         Dim frmdownload As New frmFileDownalod(strurl, strzipfile)
         frmdownload.ShowDialog(Me)
 
-        ' ExtractToDirectory throws if tenmaster.csv is already in the folder. That is why the CSV
-        ' and the zip are deleted once the import finishes.
-        ZipFile.ExtractToDirectory(strzipfile, "c:\users\public\documents\EvveNo\")
+        ' The entry is extracted to the very path that ProcessUpdate reads; the CSV and the zip are
+        ' deleted once the import finishes.
+        Using zip As ZipArchive = ZipFile.OpenRead(strzipfile)
+            zip.GetEntry("tenmaster.csv").ExtractToFile("c:\users\public\documents\EvveNo\tenmaster.csv", True)
+        End Using
 
         ProcessUpdate()
 

@@ -73,9 +73,9 @@ Module Module1
 	''' </summary>
 	Public ini As New IniFiles("c:\users\public\documents\EvveNo\EvveNo.cfg")
 	''' <summary>
-	''' Trailing backslash so a file name can be appended directly.
+	''' Trailing separator ("\" on Windows) so a file name can be appended directly.
 	''' </summary>
-	Public ApplicationFolder As String = Application.StartupPath & "\"
+	Public ApplicationFolder As String = Application.StartupPath & IO.Path.DirectorySeparatorChar
 	Public dbmaster As New clsSQLite
 	Public dbnotes As New clsSQLite
 	Public dbfcc As New clsSQLite
@@ -201,6 +201,18 @@ Module Module1
 		End Select
 		GetPlatformString = GetPlatformString & " - Build " & build.ToString
 	End Function
+
+	''' <summary>
+	''' Opens a file or web page with the program the desktop sets for it. Mono's Process.Start
+	''' does not hand a document or URL to xdg-open, so there it goes to xdg-open directly.
+	''' </summary>
+	Public Sub OpenDocument(target As String)
+		If Environment.OSVersion.Platform = PlatformID.Unix Then
+			Process.Start("xdg-open", """" & target & """")
+		Else
+			Process.Start(target)
+		End If
+	End Sub
 
 	''' <summary>
 	''' Cancelling the dialog writes nothing.

@@ -38,11 +38,11 @@ Public Class PDFUtilities
 		pdfCanvas.BeginText().SetFontAndSize(PdfFontFactory.CreateFont("C:/Windows/Fonts/Consolab.ttf", "Identity-H"), 16).MoveText(475, 137).ShowText(line2).EndText()
 		pdfCanvas.AddImage(sig, 400, 90, sig.GetWidth, False)
 
-		' Closing before Process.Start leaves the file complete and unlocked for the viewer.
+		' Closing before OpenDocument leaves the file complete and unlocked for the viewer.
 		document.Close()
 		pdf.Close()
 		writer.Close()
-		System.Diagnostics.Process.Start(filename)
+		OpenDocument(filename)
 
 	End Sub
 
@@ -93,7 +93,7 @@ Public Class PDFUtilities
 		document.Close()
 		pdf.Close()
 		writer.Close()
-		System.Diagnostics.Process.Start(filename)
+		OpenDocument(filename)
 
 
 	End Sub

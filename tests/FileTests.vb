@@ -1,0 +1,123 @@
+Imports UglyToad.PdfPig
+
+Public Class FileTests
+
+    Private Shared Function PdfText(name As String) As String
+        Using doc As PdfDocument = PdfDocument.Open(Program.Path(name))
+            Return String.Join(" ", doc.GetPage(1).GetWords().Select(Function(w) w.Text))
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub MemberCardHoldsNameCallNumberTypeAndExpiry()
+        Using p As New Program()
+            Dim d As New Dialogs With {.Input = "1001"}
+            d.Run(Sub() p.Form.mnuCard.PerformClick())
+            Assert.Equal({"File has ben stored at: " & Program.Path("Member_Card_1001.pdf")}, d.Messages)
+            Assert.Equal("John Smith W1AW 1001 Primary Expires: 01/31/2027", PdfText("Member_Card_1001.pdf"))
+            Assert.Equal({Program.Path("Member_Card_1001.pdf")}, Program.Opened())
+
+            d = New Dialogs With {.Input = "78001"}
+            d.Run(Sub() p.Form.mnuCard.PerformClick())
+            Assert.Equal("Anna Lee KD9NEW 78001 Life", PdfText("Member_Card_78001.pdf"))
+
+            d = New Dialogs With {.Input = "W1AW"}
+            d.Run(Sub() p.Form.mnuCard.PerformClick())
+            Assert.Equal({"Invalid 10-10 number, Try again"}, d.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MemberCertificateHoldsNameCallAndNumber()
+        Using p As New Program()
+            Dim d As New Dialogs With {.Input = "1002"}
+            d.Run(Sub() p.Form.mnuCert.PerformClick())
+            Assert.Equal({"File has ben stored at: " & Program.Path("Member_Cert_1002.pdf")}, d.Messages)
+            Assert.Equal("Mary Smith K1ABC 1002", PdfText("Member_Cert_1002.pdf"))
+            Assert.Equal({Program.Path("Member_Cert_1002.pdf")}, Program.Opened())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub QrzOpensThePageOfTheCallsignShown()
+        Using p As New Program()
+            p.Search("1002")
+            p.Form.mnuQRZ.PerformClick()
+            Assert.Equal({"http://www.qrz.com/db/K1ABC"}, Program.Opened())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReadmeOpensThePdfBesideTheProgram()
+        Assert.Equal(Application.StartupPath & IO.Path.DirectorySeparatorChar, ApplicationFolder)
+        Dim startup As String = ApplicationFolder
+        ' Under the test host the program's folder is the host's, so it points at the build output.
+        ApplicationFolder = Environment.CurrentDirectory & IO.Path.DirectorySeparatorChar
+        Try
+            Using p As New Program()
+                p.Form.mnuReadme.PerformClick()
+                Assert.Equal({ApplicationFolder & "EvveNoer.pdf"}, Program.Opened())
+            End Using
+        Finally
+            ApplicationFolder = startup
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub N1mmExportLeavesSilentKeysOut()
+        Using p As New Program()
+            Dim d As New Dialogs()
+            d.Run(Sub() p.Form.mnuN1MM.PerformClick())
+            Assert.Equal({"W1AW,John,CT,1001", "K1ABC,Mary,CT,1002", "KD9NEW,Anna,IL,78001", "VE3ABC,Tom Brown,ON,78002"}, File.ReadAllLines(Program.Path("n1mm_brabeza.csv")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UpdateDataFileKeepsABackupAndImportsAgain()
+        Using p As New Program()
+            p.Search("1001")
+            p.Form.Memo1.Text = "Still here"
+            p.Form.btnNoteUpdate.PerformClick()
+            Dim d As New Dialogs()
+            d.Run(Sub() p.Form.mnuUpdate.PerformClick())
+            Assert.True(File.Exists(Program.Path("tenmaster.db.bak")))
+            Assert.False(File.Exists(Program.Path("tenmaster.csv")))
+            Assert.Equal("5", dbmaster.ExecuteScalar("select count(*) from tenmaster"))
+            p.Search("1001")
+            Assert.Equal("W1AW", p.Form.edCallsign.Text)
+            Assert.Equal("Still here", p.Form.Memo1.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExitKeepsPlaceSizeAndColourForTheNextStart()
+        Using p As New Program()
+            p.Form.SetBounds(40, 30, 820, 800)
+            p.Form.BackColor = Color.LightGreen
+            p.Exit()
+            Assert.Contains("Color=" & Color.LightGreen.ToArgb(), File.ReadAllLines(Program.Path("EvveNo.cfg")))
+            p.Start()
+            Assert.Equal(New Rectangle(40, 30, 820, 800), p.Form.Bounds)
+            Assert.Equal(Color.LightGreen.ToArgb(), p.Form.BackColor.ToArgb())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NewerProgramOnTheSiteIsDownloadedStartedAndTheProgramCloses()
+        Dim version As String = Program.SiteFile("DM/tenview.version")
+        Dim d As New Dialogs With {.Reply = DialogResult.Yes}
+        File.WriteAllText(version, "99.0.0")
+        Try
+            Using p As New Program(start:=False)
+                p.Start(d)
+                Assert.Equal({"A new version exists.  Would you like to download and install it?"}, d.Messages)
+                Assert.Equal(File.ReadAllText(Program.SiteFile("DM/tenview.msi")), File.ReadAllText(Program.Path("tenview.msi")))
+                Assert.Equal({Program.Path("tenview.msi")}, Program.Opened())
+                Assert.False(p.Form.Visible)
+            End Using
+        Finally
+            File.WriteAllText(version, "1.0.0" & vbLf)
+        End Try
+    End Sub
+
+End Class
