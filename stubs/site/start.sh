@@ -7,7 +7,8 @@ here=$(cd "$(dirname "$0")" && pwd)
 tls=$here/tls
 mkdir -p "$tls"
 if [ ! -f "$tls/ca.crt" ]; then
-  openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj "/CN=Club roster stand-in CA" \
+  # A new subject each time, since Mono's store keeps the first authority of a subject it saw.
+  openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj "/CN=Club roster stand-in CA $(date +%s)" \
     -keyout "$tls/ca.key" -out "$tls/ca.crt" 2>/dev/null
   openssl req -newkey rsa:2048 -nodes -subj "/CN=www.clubroster.example" \
     -keyout "$tls/site.key" -out "$tls/site.csr" 2>/dev/null
