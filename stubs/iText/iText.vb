@@ -129,6 +129,8 @@ Namespace iText.Kernel.Pdf
 
 		Public Sub New(writer As PdfWriter)
 			Me.writer = writer
+			' PDFsharp deflates an empty content stream into an invalid one, so they stay plain.
+			Pdf.Options.CompressContentStreams = False
 		End Sub
 
 		Public Function AddNewPage() As PdfPage
