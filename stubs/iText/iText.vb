@@ -77,7 +77,7 @@ Namespace iText.Kernel.Font
 
 		Friend Shared Sub Add(path As String)
 			SyncLock Fonts
-				If Fonts.Count = 0 AndAlso Not TypeOf GlobalFontSettings.FontResolver Is FileFontResolver Then
+				If Not TypeOf GlobalFontSettings.FontResolver Is FileFontResolver Then
 					GlobalFontSettings.FontResolver = New FileFontResolver()
 				End If
 				If Not Fonts.ContainsKey(path) Then Fonts(path) = System.IO.File.ReadAllBytes(path)
