@@ -1,10 +1,20 @@
 Imports UglyToad.PdfPig
+Imports UglyToad.PdfPig.Geometry
 
 Public Class FileTests
 
     Private Shared Function PdfText(name As String) As String
         Using doc As PdfDocument = PdfDocument.Open(Program.Path(name))
             Return String.Join(" ", doc.GetPage(1).GetWords().Select(Function(w) w.Text))
+        End Using
+    End Function
+
+    ' The words that the signature, the last image drawn on the page, covers.
+    Private Shared Function Hidden(name As String) As String
+        Using doc As PdfDocument = PdfDocument.Open(Program.Path(name))
+            Dim page = doc.GetPage(1)
+            Dim signature = page.GetImages().Last().BoundingBox
+            Return String.Join(" ", page.GetWords().Where(Function(w) w.BoundingBox.IntersectsWith(signature)).Select(Function(w) w.Text))
         End Using
     End Function
 
@@ -15,6 +25,7 @@ Public Class FileTests
             d.Run(Sub() p.Form.mnuCard.PerformClick())
             Assert.Equal({"File has ben stored at: " & Program.Path("Member_Card_1001.pdf")}, d.Messages)
             Assert.Equal("John Smith W1AW 1001 Primary Expires: 01/31/2027", PdfText("Member_Card_1001.pdf"))
+            Assert.Equal("", Hidden("Member_Card_1001.pdf"))
             Assert.Equal({Program.Path("Member_Card_1001.pdf")}, Program.Opened())
 
             d = New Dialogs With {.Input = "78001"}
@@ -34,6 +45,7 @@ Public Class FileTests
             d.Run(Sub() p.Form.mnuCert.PerformClick())
             Assert.Equal({"File has ben stored at: " & Program.Path("Member_Cert_1002.pdf")}, d.Messages)
             Assert.Equal("Mary Smith K1ABC 1002", PdfText("Member_Cert_1002.pdf"))
+            Assert.Equal("", Hidden("Member_Cert_1002.pdf"))
             Assert.Equal({Program.Path("Member_Cert_1002.pdf")}, Program.Opened())
         End Using
     End Sub
