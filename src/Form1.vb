@@ -75,11 +75,13 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        ' A minimized window keeps the place and size it had before it was minimized.
+        Dim place As Rectangle = If(WindowState = FormWindowState.Minimized, RestoreBounds, Bounds)
 
-        ini.WriteInteger("Settings", "Form1_Top", Top)
-        ini.WriteInteger("Settings", "Form1_Left", Left)
-        ini.WriteInteger("Settings", "Form1_Height", Height)
-        ini.WriteInteger("Settings", "Form1_Width", Width)
+        ini.WriteInteger("Settings", "Form1_Top", place.Top)
+        ini.WriteInteger("Settings", "Form1_Left", place.Left)
+        ini.WriteInteger("Settings", "Form1_Height", place.Height)
+        ini.WriteInteger("Settings", "Form1_Width", place.Width)
         ini.WriteInteger("Settings", "Color", BackColor.ToArgb)
 
     End Sub
@@ -117,8 +119,13 @@ Public Class Form1
         'create database if it doesn't exist
         If File.Exists("c:\users\public\documents\EvveNo\tenmaster.db") = False Then
             ' On first run the data is downloaded and imported before the database is opened
-            ' below.
+            ' below. When that fails there is no database, so the program closes and the next
+            ' start downloads again.
             FetchData()
+            If File.Exists("c:\users\public\documents\EvveNo\tenmaster.db") = False Then
+                Close()
+                Return
+            End If
         End If
 
         dbmaster.OpenDatabase("c:\users\public\documents\EvveNo\tenmaster.db")
@@ -170,13 +177,13 @@ Public Class Form1
 
     ''' <summary>
     ''' Downloads the new installer the way FetchData downloads the data, starts it and closes the
-    ''' program so that the installer can replace it.
+    ''' program so that the installer can replace it. A failed download leaves the program open.
     ''' </summary>
     Private Sub ProgramUpdate()
         Dim strfile As String = "c:\users\public\documents\EvveNo\tenview.msi"
 
         Dim frmdownload As New frmFileDownalod("https://www.clubroster.example/download/DM/tenview.msi", strfile)
-        frmdownload.ShowDialog(Me)
+        If frmdownload.ShowDialog(Me) <> DialogResult.OK Then Return
 
         OpenDocument(strfile)
         Me.Close()
@@ -185,8 +192,8 @@ Public Class Form1
     ''' <summary>
     ''' Compares the program's ProductVersion with the version text on the server as System.Version
     ''' values. Comparing by parts, 1.10.0 counts as newer than 1.9.0, where a plain string
-    ''' comparison would rank it lower. Any failure is thrown on as a new exception, unlike
-    ''' CheckUpdate, which reports and returns False.
+    ''' comparison would rank it lower. Like CheckUpdate, any failure shows its message and
+    ''' returns False.
     ''' </summary>
     Private Function CheckForUpdate() As Boolean
 
@@ -211,7 +218,7 @@ Public Class Form1
             Newupdate = New System.Version(strversionavailable) > Curversion
 
         Catch ex As Exception
-            Throw New Exception("Oops!! ERROR has occured, something is wrong with your address")
+            MessageBox.Show(Me, ex.Message)
 
 
         End Try
@@ -558,6 +565,11 @@ Public Class Form1
 
             strQuery = "select ten,callsign,name,member,Expr_Date from tenmaster where ten=" & strTen
             dt = dbmaster.ExecuteQuery(strQuery)
+            If dt.Rows.Count = 0 Then
+                MessageBox.Show(Me, "No Record Found!")
+                edSearch.Focus()
+                Exit Sub
+            End If
             dr = dt.Rows(0)
             strName = dr.Item("Name").ToString & " " & dr.Item("Callsign").ToString & " " & dr.Item("Ten").ToString
             strMember = ""
@@ -631,6 +643,12 @@ Public Class Form1
 
             strQuery = "select ten,callsign,name from tenmaster where ten=" & strTen
             dt = dbmaster.ExecuteQuery(strQuery)
+            If dt.Rows.Count = 0 Then
+                imgsig.Dispose()
+                MessageBox.Show(Me, "No Record Found!")
+                edSearch.Focus()
+                Exit Sub
+            End If
             dr = dt.Rows(0)
             strName = dr.Item("Name").ToString & "   " & dr.Item("Callsign").ToString
             strNumber = dr.Item("Ten").ToString
@@ -640,6 +658,7 @@ Public Class Form1
 
             strFile = strFolder & "Member_Cert_" & strTen & ".pdf"
             PDFUtilities.Certificate(strFile, strName, strNumber, bmpsig)
+            bmpsig.Dispose()
             msg = "File has ben stored at: " & strFile
             MessageBox.Show(Me, msg)
 
@@ -650,6 +669,7 @@ Public Class Form1
 
         End If
 
+        imgsig.Dispose()
         edSearch.Focus()
 
     End Sub
@@ -836,15 +856,29 @@ Public Class Form1
         dbmaster.OpenDatabase("c:\users\public\documents\EvveNo\tenmaster.db")
 
         Dim frmdownload As New frmFileDownalod(strurl, strzipfile)
-        frmdownload.ShowDialog(Me)
 
-        ' The entry is extracted to the very path that ProcessUpdate reads; the CSV and the zip are
-        ' deleted once the import finishes.
-        Using zip As ZipArchive = ZipFile.OpenRead(strzipfile)
-            zip.GetEntry("tenmaster.csv").ExtractToFile("c:\users\public\documents\EvveNo\tenmaster.csv", True)
-        End Using
+        Try
+            If frmdownload.ShowDialog(Me) <> DialogResult.OK Then Throw New IOException("The data file was not downloaded")
 
-        ProcessUpdate()
+            ' The entry is extracted to the very path that ProcessUpdate reads; the CSV and the zip
+            ' are deleted once the import finishes.
+            Using zip As ZipArchive = ZipFile.OpenRead(strzipfile)
+                zip.GetEntry("tenmaster.csv").ExtractToFile("c:\users\public\documents\EvveNo\tenmaster.csv", True)
+            End Using
+
+            ProcessUpdate()
+        Catch ex As Exception
+            ' A failed download or import puts the backup back; closing the database first drops
+            ' the import's open transaction.
+            dbmaster.CloseDatabase()
+            File.Delete("c:\users\public\documents\EvveNo\tenmaster.db")
+            ProgressBar1.Visible = False
+            MessageBox.Show(Me, ex.Message)
+            ' On the first run there is no backup and so no database, and Form1_Load closes.
+            If File.Exists("c:\users\public\documents\EvveNo\tenmaster.db.bak") = False Then Return
+            File.Copy("c:\users\public\documents\EvveNo\tenmaster.db.bak", "c:\users\public\documents\EvveNo\tenmaster.db")
+            dbmaster.OpenDatabase("c:\users\public\documents\EvveNo\tenmaster.db")
+        End Try
 
         File.Delete("c:\users\public\documents\EvveNo\tenmaster.csv.zip")
         File.Delete("c:\users\public\documents\EvveNo\tenmaster.csv")

@@ -35,7 +35,7 @@ Module Module1
 	Public Const zipSQLNoSK As String = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry from tenmaster where Zip like *** and status != 2"
 	Public Const PrevCallSQL As String = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry,Status from tenmaster where PrevCall1 like *** or PrevCall2 like *** or PrevCall3 like *** or PrevCall4 like *** or PrevCall5 like ***"
 	Public Const PrevCallSQL1 As String = "select * from tenmaster where PrevCall1 like *** or PrevCall2 like *** or PrevCall3 like *** or PrevCall4 like *** or PrevCall5 like ***"
-	Public Const PrevCallSQLNoSK As String = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry,Status from tenmaster where PrevCall1 like *** or PrevCall2 like *** or PrevCall3 like *** or PrevCall4 like *** or PrevCall5 like *** and status != 2"
+	Public Const PrevCallSQLNoSK As String = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry,Status from tenmaster where (PrevCall1 like *** or PrevCall2 like *** or PrevCall3 like *** or PrevCall4 like *** or PrevCall5 like ***) and status != 2"
 
 	Public Const DownloadFileName As String = "https://www.clubroster.example/download/DM/tenmaster.db"
 	''' <summary>
@@ -58,7 +58,7 @@ Module Module1
 	''' e.g. "03-15-2021" becomes "2021-03-15". "***" is the start date and "&amp;&amp;&amp;" the
 	''' end date, both inclusive.
 	''' </summary>
-	Public Const LastChgSQL As String = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry,LstChange,Status from tenmaster where date(substr(LstChange, 7, 4)||'-'||substr(LstChange, 1,2)||'-'||substr(LstChange, 4,2)) >= Date(***) and date(substr(LstChange, 7, 4)||''-''||substr(LstChange, 1,2)||'-'||substr(LstChange, 4,2)) <= Date(&&&)"
+	Public Const LastChgSQL As String = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry,LstChange,Status from tenmaster where date(substr(LstChange, 7, 4)||'-'||substr(LstChange, 1,2)||'-'||substr(LstChange, 4,2)) >= Date(***) and date(substr(LstChange, 7, 4)||'-'||substr(LstChange, 1,2)||'-'||substr(LstChange, 4,2)) <= Date(&&&)"
 
 	''' <summary>
 	''' Ends with an open quote, so the caller appends the call sign and then the closing quote.
@@ -116,7 +116,7 @@ Module Module1
 		' An empty or non-numeric build string throws here, during module initialization.
 		Dim build As Integer = CInt(osVer)
 		' An unlisted build leaves the name empty, e.g. 12345 gives " - Build 12345". A listed one
-		' such as 19045 gives "Windows 10, Version 22H1 - Build 19045".
+		' such as 19045 gives "Windows 10, Version 22H2 - Build 19045".
 		Select Case build
 			Case 511
 				GetPlatformString = "Windows NT 3.1"
@@ -189,7 +189,7 @@ Module Module1
 			Case 19044
 				GetPlatformString = "Windows 10, Version 21H2"
 			Case 19045
-				GetPlatformString = "Windows 10, Version 22H1"
+				GetPlatformString = "Windows 10, Version 22H2"
 			Case 20348
 				GetPlatformString = "Windows Server 2022"
 			Case 22000

@@ -56,23 +56,24 @@ Public Class PDFUtilities
 		Else
 			pointsize = 12
 		End If
-		Dim font As String = ""
+		Dim font As System.Drawing.Font
 
 		Dim pdf As New PdfDocument(writer)
 		Dim document As New Document(pdf, PageSize.LETTER)
 		Dim NormalFont As PdfFont = PdfFontFactory.CreateFont("C:/Windows/Fonts/Arialbd.ttf", "Identity-H")
-		font = "Arialbd"
-		Dim size As System.Drawing.Size = TextRenderer.MeasureText(line1, New System.Drawing.Font(font, pointsize))
+		font = New System.Drawing.Font("Arial", pointsize, System.Drawing.FontStyle.Bold)
+		Dim size As System.Drawing.Size = TextRenderer.MeasureText(line1, font)
 		' MeasureText gives pixels at 96 DPI, and dividing by 1.33333 converts them to points.
 		' This centres line1 across the 241-pt card image at x=10. For example, 200 px is 150 pt,
 		' so start = 10 + (241-150)/2 = 55.5.
 		Dim start As Single = 10 + (241 - (size.Width / 1.33333)) / 2
-		Dim size2 As System.Drawing.Size = TextRenderer.MeasureText(line3, New System.Drawing.Font(font, pointsize))
+		Dim size2 As System.Drawing.Size = TextRenderer.MeasureText(line3, font)
 		' line2 and line3 centre over 311 pt, wider than the image.
 		Dim start2 As Single = 10 + (311 - (size2.Width / 1.33333)) / 2
 
-		Dim size3 As System.Drawing.Size = TextRenderer.MeasureText(line2, New System.Drawing.Font(font, pointsize))
+		Dim size3 As System.Drawing.Size = TextRenderer.MeasureText(line2, font)
 		Dim start3 As Single = 10 + (311 - (size3.Width / 1.33333)) / 2
+		font.Dispose()
 
 		' No layout element is added here, so the page must be created explicitly before drawing.
 		pdf.AddNewPage()

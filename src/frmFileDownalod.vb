@@ -68,6 +68,13 @@ Public Class frmFileDownalod
     End Sub
 
     Private Sub Client_DownloadFileCompleted(ByVal sender As Object, ByVal e As AsyncCompletedEventArgs) Handles Client.DownloadFileCompleted
+        ' A failed download shows its error and closes the dialog with Abort, so the caller uses
+        ' no missing or partial file.
+        If e.Error IsNot Nothing Then
+            MessageBox.Show(Me, e.Error.Message)
+            DialogResult = DialogResult.Abort
+            Return
+        End If
         finished = True
         ' Setting DialogResult closes a modally shown dialog.
         DialogResult = DialogResult.OK

@@ -120,6 +120,10 @@ Public Class frmTableView
 
         ElseIf rbLastChange.Checked Then
             parms = srchstr.Split(" "c)
+            If parms.Length < 2 Then
+                MessageBox.Show(Me, "Enter a start and end date (YYYY-MM-DD YYYY-MM-DD)")
+                Exit Sub
+            End If
             ' LstChange is stored as MM-DD-YYYY, so it is rebuilt as YYYY-MM-DD before date()
             ' compares it; for example "03-15-2021" becomes "2021-03-15". The input must be two
             ' dates split by one space, and both ends are inclusive.

@@ -35,6 +35,10 @@ Public Class FileTests
             d = New Dialogs With {.Input = "W1AW"}
             d.Run(Sub() p.Form.mnuCard.PerformClick())
             Assert.Equal({"Invalid 10-10 number, Try again"}, d.Messages)
+
+            d = New Dialogs With {.Input = "99999"}
+            d.Run(Sub() p.Form.mnuCard.PerformClick())
+            Assert.Equal({"No Record Found!"}, d.Messages)
         End Using
     End Sub
 
@@ -47,6 +51,10 @@ Public Class FileTests
             Assert.Equal("Mary Smith K1ABC 1002", PdfText("Member_Cert_1002.pdf"))
             Assert.Equal("", Hidden("Member_Cert_1002.pdf"))
             Assert.Equal({Program.Path("Member_Cert_1002.pdf")}, Program.Opened())
+
+            d = New Dialogs With {.Input = "99999"}
+            d.Run(Sub() p.Form.mnuCert.PerformClick())
+            Assert.Equal({"No Record Found!"}, d.Messages)
         End Using
     End Sub
 
@@ -102,6 +110,47 @@ Public Class FileTests
     End Sub
 
     <Fact>
+    Public Sub UpdateDataFileThatFailsKeepsTheData()
+        Dim zip As String = Program.SiteFile("tenmaster.csv.zip")
+        Dim failed As String() = {"The remote server returned an error: (404) Not Found.", "The data file was not downloaded"}
+        File.Move(zip, zip & ".keep")
+        Try
+            Using p As New Program(start:=False)
+                ' A first start that can't download closes, and the next start downloads again.
+                Dim d As New Dialogs()
+                p.Start(d)
+                Assert.Equal(failed, d.Messages)
+                Application.DoEvents()
+                Assert.True(p.Form.IsDisposed)
+                Assert.False(File.Exists(Program.Path("tenmaster.db")))
+                File.Move(zip & ".keep", zip)
+                p.Start()
+                File.Move(zip, zip & ".keep")
+
+                d = New Dialogs()
+                d.Run(Sub() p.Form.mnuUpdate.PerformClick())
+                Assert.Equal(failed, d.Messages)
+
+                ' A line short of fields stops the import.
+                Using archive As ZipArchive = ZipFile.Open(zip, ZipArchiveMode.Create), w As New StreamWriter(archive.CreateEntry("tenmaster.csv").Open())
+                    w.WriteLine("1004|N0BAD")
+                End Using
+                d = New Dialogs()
+                d.Run(Sub() p.Form.mnuUpdate.PerformClick())
+                Assert.Equal(1, d.Messages.Count)
+                Assert.Equal("5", dbmaster.ExecuteScalar("select count(*) from tenmaster"))
+                p.Search("1001")
+                Assert.Equal("W1AW", p.Form.edCallsign.Text)
+            End Using
+        Finally
+            If File.Exists(zip & ".keep") Then
+                File.Delete(zip)
+                File.Move(zip & ".keep", zip)
+            End If
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ExitKeepsPlaceSizeAndColourForTheNextStart()
         Using p As New Program()
             p.Form.SetBounds(40, 30, 820, 800)
@@ -129,6 +178,34 @@ Public Class FileTests
             End Using
         Finally
             File.WriteAllText(version, "1.0.0" & vbLf)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ProgramCheckOrDownloadThatFailsLeavesTheProgramRunning()
+        Dim version As String = Program.SiteFile("DM/tenview.version")
+        Dim msi As String = Program.SiteFile("DM/tenview.msi")
+        File.Move(version, version & ".keep")
+        Try
+            Using p As New Program(start:=False)
+                Dim d As New Dialogs()
+                p.Start(d)
+                Assert.Equal({"The remote server returned an error: (404) Not Found."}, d.Messages)
+                Assert.True(p.Form.Visible)
+                p.Exit()
+
+                File.WriteAllText(version, "99.0.0")
+                File.Move(msi, msi & ".keep")
+                d = New Dialogs With {.Reply = DialogResult.Yes}
+                p.Start(d)
+                Assert.Equal({"A new version exists.  Would you like to download and install it?", "The remote server returned an error: (404) Not Found."}, d.Messages)
+                Assert.Empty(Program.Opened())
+                Assert.True(p.Form.Visible)
+            End Using
+        Finally
+            File.Delete(version)
+            File.Move(version & ".keep", version)
+            If File.Exists(msi & ".keep") Then File.Move(msi & ".keep", msi)
         End Try
     End Sub
 

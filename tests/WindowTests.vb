@@ -19,6 +19,7 @@ Public Class WindowTests
             Dim rows As New List(Of Integer)
             Dim countries As New List(Of String)
             Dim exported As String() = Nothing
+            Dim shown As New Dialogs()
             OpenWindow(Of frmTableView)(p, p.Form.mnuTable,
                 Sub(t)
                     Assert.Equal(Color.LightBlue, t.BackColor)
@@ -39,6 +40,8 @@ Public Class WindowTests
                     t.edSearch.Text = "2022-01-01 2024-12-31"
                     t.btnSearch.PerformClick()
                     rows.Add(t.dgv.Rows.Count)
+                    t.edSearch.Text = "2022-01-01"
+                    shown.Run(Sub() t.btnSearch.PerformClick())
                     t.rbCountry.Checked = True
                     t.cboCTY.SelectedItem = "CANADA"
                     t.btnSearch.PerformClick()
@@ -49,6 +52,7 @@ Public Class WindowTests
                 End Sub)
             Assert.Equal({"", "CANADA"}, countries)
             Assert.Equal({2, 3, 2, 3, 1}, rows)
+            Assert.Equal({"Enter a start and end date (YYYY-MM-DD YYYY-MM-DD)"}, shown.Messages)
             Assert.Equal({"Ten,CallSign,Name,Addr1,Addr2,City,State,Zip,Cntry", "78002,VE3ABC,Tom Brown,1 King St,,Toronto,ON,M5H 2N2,CANADA"}, exported)
         End Using
     End Sub
@@ -76,7 +80,7 @@ Public Class WindowTests
             Dim texts As String() = Nothing
             OpenWindow(Of AboutBox)(p, p.Form.mnuAbout,
                 Sub(a) texts = {a.LabelProductName.Text, a.LabelVersion.Text, a.LabelOS.Text})
-            Assert.Equal({"BrabeZa Viewer", "Version 1.0.0.0", "Windows 10, Version 22H1 - Build 19045"}, texts)
+            Assert.Equal({"BrabeZa Viewer", "Version 1.0.0.0", "Windows 10, Version 22H2 - Build 19045"}, texts)
         End Using
     End Sub
 
