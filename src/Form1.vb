@@ -43,14 +43,14 @@ Public Class Form1
     Private mbycallsign As Boolean
     Public Property ByCallsign() As Boolean
         Get
-            mbycallsign = ini.GetBoolean("Settings", "ByCallSign", False)
+            mbycallsign = ini.GetBoolean(section, "ByCallSign", False)
             Return mbycallsign
         End Get
         Set
             mbycallsign = Value
 
             'same information stored in ini file to make life easier on transfer between computers
-            ini.WriteBoolean("Settings", "ByCallsign", mbycallsign)
+            ini.WriteBoolean(section, "ByCallsign", mbycallsign)
 
             mnuFamily.Checked = mbycallsign
         End Set
@@ -78,11 +78,11 @@ Public Class Form1
         ' A minimized window keeps the place and size it had before it was minimized.
         Dim place As Rectangle = If(WindowState = FormWindowState.Minimized, RestoreBounds, Bounds)
 
-        ini.WriteInteger("Settings", "Form1_Top", place.Top)
-        ini.WriteInteger("Settings", "Form1_Left", place.Left)
-        ini.WriteInteger("Settings", "Form1_Height", place.Height)
-        ini.WriteInteger("Settings", "Form1_Width", place.Width)
-        ini.WriteInteger("Settings", "Color", BackColor.ToArgb)
+        ini.WriteInteger(section, "Form1_Top", place.Top)
+        ini.WriteInteger(section, "Form1_Left", place.Left)
+        ini.WriteInteger(section, "Form1_Height", place.Height)
+        ini.WriteInteger(section, "Form1_Width", place.Width)
+        ini.WriteInteger(section, "Color", BackColor.ToArgb)
 
     End Sub
 
@@ -92,15 +92,15 @@ Public Class Form1
 
         ' The lookup menu is enabled, and the FCC database opened further down, only when that
         ' file exists.
-        mnuCallsearch.Enabled = File.Exists("c:\users\public\documents\CallSearch\FCCdata.db")
+        mnuCallsearch.Enabled = File.Exists(CSFILE)
 
         CardFile = Application.StartupPath & "\CARD1.JPG"
         CertFile = Application.StartupPath & "\MemberCert.JPG"
         SigFile = Application.StartupPath & "\DefaultSignature.JPG"
 
-        UserFolder = ("c:\users\public\documents\EvveNo\")
+        UserFolder = Workfolder
         ' The colour is stored as a single ARGB integer, the same form FormClosed writes.
-        BackColor = Color.FromArgb(ini.GetInteger("Settings", "Color", Color.Cornsilk.ToArgb))
+        BackColor = Color.FromArgb(ini.GetInteger(section, "Color", Color.Cornsilk.ToArgb))
 
         'create user folder if not existing
         If Directory.Exists(UserFolder) = False Then
@@ -109,43 +109,40 @@ Public Class Form1
 
         ' The saved position and size are restored, and the designer values serve as defaults when
         ' nothing was stored yet.
-        Top = ini.GetInteger("Settings", "Form1_Top", Top)
-        Left = ini.GetInteger("Settings", "Form1_Left", Left)
-        Height = ini.GetInteger("Settings", "Form1_Height", Height)
-        Width = ini.GetInteger("Settings", "Form1_Width", Width)
+        Top = ini.GetInteger(section, "Form1_Top", Top)
+        Left = ini.GetInteger(section, "Form1_Left", Left)
+        Height = ini.GetInteger(section, "Form1_Height", Height)
+        Width = ini.GetInteger(section, "Form1_Width", Width)
 
         mnuFamily.Checked = ByCallsign
 
         'create database if it doesn't exist
-        If File.Exists("c:\users\public\documents\EvveNo\tenmaster.db") = False Then
+        If File.Exists(DBFILE) = False Then
             ' On first run the data is downloaded and imported before the database is opened
             ' below. When that fails there is no database, so the program closes and the next
             ' start downloads again.
             FetchData()
-            If File.Exists("c:\users\public\documents\EvveNo\tenmaster.db") = False Then
+            If File.Exists(DBFILE) = False Then
                 Close()
                 Return
             End If
         End If
 
-        dbmaster.OpenDatabase("c:\users\public\documents\EvveNo\tenmaster.db")
+        dbmaster.OpenDatabase(DBFILE)
 
         'create user notes database table if it doesn't exist
-        If File.Exists("c:\users\public\documents\EvveNo\notes.db") = False Then
+        If File.Exists(NOTEFILE) = False Then
             ' TEN is the primary key, so each member can have at most one note. btnNoteUpdate
             ' therefore checks for an existing row and then chooses update or insert.
-            dbnotes.OpenDatabase("c:\users\public\documents\EvveNo\notes.db")
-            dbnotes.ExecuteNonQuery("CREATE TABLE [usernotes](" &
-            "[TEN] INT PRIMARY KEY NOT NULL," &
-            "[NOTE] TEXT NOT NULL);"
-            )
+            dbnotes.OpenDatabase(NOTEFILE)
+            dbnotes.ExecuteNonQuery(CREATENOTES)
             dbnotes.CloseDatabase()
         End If
 
-        dbnotes.OpenDatabase("c:\users\public\documents\EvveNo\notes.db")
+        dbnotes.OpenDatabase(NOTEFILE)
 
-        If File.Exists("c:\users\public\documents\CallSearch\FCCdata.db") Then
-            dbfcc.OpenDatabase("c:\users\public\documents\CallSearch\FCCdata.db")
+        If File.Exists(CSFILE) Then
+            dbfcc.OpenDatabase(CSFILE)
         End If
 
         strVersion = "select LastModifiedTime from version"
@@ -544,7 +541,7 @@ Public Class Form1
     Private Sub mnuCard_Click(sender As Object, e As EventArgs) Handles mnuCard.Click
 
         Dim strCode As String
-        Dim strFolder As String = "c:\users\public\documents\EvveNo\"
+        Dim strFolder As String = Workfolder
         Dim strQuery As String
         Dim dt As DataTable
         Dim dr As DataRow
@@ -623,7 +620,7 @@ Public Class Form1
 
     Private Sub mnuCert_Click(sender As Object, e As EventArgs) Handles mnuCert.Click
         Dim strCode As String
-        Dim strFolder As String = "c:\users\public\documents\EvveNo\"
+        Dim strFolder As String = Workfolder
         Dim strQuery As String
         Dim dt As DataTable
         Dim dr As DataRow
@@ -807,7 +804,7 @@ Public Class Form1
     Private Sub mnuQRZ_Click(sender As Object, e As EventArgs) Handles mnuQRZ.Click
 
         If Not edCallsign.Text = "" Then
-            Dim strUrl As String = "http://www.qrz.com/db/" & edCallsign.Text
+            Dim strUrl As String = QRZLink & edCallsign.Text
             OpenDocument(strUrl)
         End If
 
@@ -831,8 +828,8 @@ Public Class Form1
     End Sub
 
     Private Sub FetchData()
-        Dim strurl As String = "https://www.clubroster.example/download/tenmaster.csv.zip"
-        Dim strzipfile As String = "c:\users\public\documents\EvveNo\tenmaster.csv.zip"
+        Dim strurl As String = REMOTEFILE
+        Dim strzipfile As String = LOCALFILE
 
 
         ' The database is closed before its file is copied and deleted, so the open connection
@@ -845,15 +842,15 @@ Public Class Form1
             File.Delete("c:\users\public\documents\EvveNo\tenmaster.db.bak")
         End If
 
-        If File.Exists("c:\users\public\documents\EvveNo\tenmaster.db") Then
-            File.Copy("c:\users\public\documents\EvveNo\tenmaster.db", "c:\users\public\documents\EvveNo\tenmaster.db.bak")
-            File.Delete("c:\users\public\documents\EvveNo\tenmaster.db")
+        If File.Exists(DBFILE) Then
+            File.Copy(DBFILE, "c:\users\public\documents\EvveNo\tenmaster.db.bak")
+            File.Delete(DBFILE)
 
         End If
 
         ' Reopening at the same path, after the old file is gone, gives the import a new database
         ' file.
-        dbmaster.OpenDatabase("c:\users\public\documents\EvveNo\tenmaster.db")
+        dbmaster.OpenDatabase(DBFILE)
 
         Dim frmdownload As New frmFileDownalod(strurl, strzipfile)
 
@@ -871,16 +868,16 @@ Public Class Form1
             ' A failed download or import puts the backup back; closing the database first drops
             ' the import's open transaction.
             dbmaster.CloseDatabase()
-            File.Delete("c:\users\public\documents\EvveNo\tenmaster.db")
+            File.Delete(DBFILE)
             ProgressBar1.Visible = False
             MessageBox.Show(Me, ex.Message)
             ' On the first run there is no backup and so no database, and Form1_Load closes.
             If File.Exists("c:\users\public\documents\EvveNo\tenmaster.db.bak") = False Then Return
-            File.Copy("c:\users\public\documents\EvveNo\tenmaster.db.bak", "c:\users\public\documents\EvveNo\tenmaster.db")
-            dbmaster.OpenDatabase("c:\users\public\documents\EvveNo\tenmaster.db")
+            File.Copy("c:\users\public\documents\EvveNo\tenmaster.db.bak", DBFILE)
+            dbmaster.OpenDatabase(DBFILE)
         End Try
 
-        File.Delete("c:\users\public\documents\EvveNo\tenmaster.csv.zip")
+        File.Delete(LOCALFILE)
         File.Delete("c:\users\public\documents\EvveNo\tenmaster.csv")
 
         GetHighTen()

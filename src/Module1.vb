@@ -68,10 +68,7 @@ Module Module1
 
 	Public Const QRZLink As String = "http://www.qrz.com/db/"
 
-	''' <summary>
-	''' Same path as RegPath; change both together.
-	''' </summary>
-	Public ini As New IniFiles("c:\users\public\documents\EvveNo\EvveNo.cfg")
+	Public ini As New IniFiles(RegPath)
 	''' <summary>
 	''' Trailing separator ("\" on Windows) so a file name can be appended directly.
 	''' </summary>
