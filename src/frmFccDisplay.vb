@@ -7,11 +7,7 @@ Public Class frmFccDisplay
         ' Single quotes are doubled so a callsign containing one stays inside the SQL string
         ' literal. Only active amateur licences match, with the three tables joined on
         ' unique_system_identifier.
-        Dim mstr = "select * from [fcc_en],[fcc_am],[fcc_hd] where [fcc_en].unique_system_identifier=[fcc_hd].unique_system_identifier " &
-                    "and [fcc_en].unique_system_identifier=[fcc_am].unique_system_identifier " &
-                    "and [fcc_hd].license_status='A' " &
-                    "and [fcc_en].service='AMAT' " &
-                    "and [fcc_en].call_sign='" & Replace(callsign, "'", "''") & "'"
+        Dim mstr = sql_template & Replace(callsign, "'", "''") & "'"
         Dim dt As DataTable = dbfcc.ExecuteQuery(mstr)
         If dt.Rows.Count = 0 Then
             MessageBox.Show("No FCC record found for " & callsign)

@@ -89,9 +89,9 @@ Public Class frmTableView
             If cbSK.Checked = True Then
                 ' Rows with status 2 are the ones the Silent Keys box leaves out. The trailing %
                 ' makes this a prefix match, so "123" finds "12345".
-                qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry from tenmaster where Zip like *** and status != 2".Replace("***", "'" & srchstr & "%'")
+                qry = zipSQLNoSK.Replace("***", "'" & srchstr & "%'")
             Else
-                qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry,Status from tenmaster where Zip like ***".Replace("***", "'" & srchstr & "%'")
+                qry = zipSQL.Replace("***", "'" & srchstr & "%'")
 
             End If
         ElseIf rbPreviousCall.Checked Then
@@ -99,23 +99,23 @@ Public Class frmTableView
                 ' The parentheses make the status filter apply to all five PrevCall columns;
                 ' without them AND would bind only to PrevCall5. There is no wildcard, so the
                 ' whole call sign must match.
-                qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry,Status from tenmaster where (PrevCall1 like *** or PrevCall2 like *** or PrevCall3 like *** or PrevCall4 like *** or PrevCall5 like ***) and status != 2".Replace("***", "'" & srchstr & "'")
+                qry = PrevCallSQLNoSK.Replace("***", "'" & srchstr & "'")
             Else
-                qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry,Status from tenmaster where PrevCall1 like *** or PrevCall2 like *** or PrevCall3 like *** or PrevCall4 like *** or PrevCall5 like ***".Replace("***", "'" & srchstr & "'")
+                qry = PrevCallSQL.Replace("***", "'" & srchstr & "'")
             End If
         ElseIf rbCity.Checked Then
             If cbSK.Checked = True Then
-                qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry from tenmaster where City like *** and status != 2 order by state,city".Replace("***", "'" & srchstr & "%'")
+                qry = citySQLNoSK.Replace("***", "'" & srchstr & "%'")
             Else
-                qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry,Status from tenmaster where City like *** order by state,city".Replace("***", "'" & srchstr & "%'")
+                qry = citySQL.Replace("***", "'" & srchstr & "%'")
             End If
 
         ElseIf rbName.Checked Then
             If cbSK.Checked = True Then
                 ' The name is wrapped in % on both sides, so it matches anywhere in the name.
-                qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry from tenmaster where name like *** and status != 2 order by name".Replace("***", "'%" & srchstr & "%'")
+                qry = nameSQLNoSK.Replace("***", "'%" & srchstr & "%'")
             Else
-                qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry,Status from tenmaster where name like *** order by name".Replace("***", "'%" & srchstr & "%'")
+                qry = nameSQL.Replace("***", "'%" & srchstr & "%'")
             End If
 
         ElseIf rbLastChange.Checked Then
@@ -127,21 +127,21 @@ Public Class frmTableView
             ' LstChange is stored as MM-DD-YYYY, so it is rebuilt as YYYY-MM-DD before date()
             ' compares it; for example "03-15-2021" becomes "2021-03-15". The input must be two
             ' dates split by one space, and both ends are inclusive.
-            qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry,LstChange,Status from tenmaster where date(substr(LstChange, 7, 4)||'-'||substr(LstChange, 1,2)||'-'||substr(LstChange, 4,2)) >= Date(***) and date(substr(LstChange, 7, 4)||'-'||substr(LstChange, 1,2)||'-'||substr(LstChange, 4,2)) <= Date(&&&)".Replace("***", "'" & parms(0) & "'").Replace("&&&", "'" & parms(1) & "'")
+            qry = LastChgSQL.Replace("***", "'" & parms(0) & "'").Replace("&&&", "'" & parms(1) & "'")
         ElseIf rbPrefix.Checked Then
             If cbSK.Checked = True Then
-                qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry from tenmaster where callsign like *** and status != 2".Replace("***", "'" & srchstr & "%'")
+                qry = PrefixSQLNoSK.Replace("***", "'" & srchstr & "%'")
             Else
-                qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry from tenmaster where callsign like ***".Replace("***", "'" & srchstr & "%'")
+                qry = PrefixSQL.Replace("***", "'" & srchstr & "%'")
             End If
 
         ElseIf rbCountry.Checked Then
             If cbSK.Checked = True Then
                 ' The country comes from the drop-down, not the text box. The trailing % also
                 ' matches any country whose name starts with the selected one.
-                qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry from tenmaster where cntry like *** and status != 2".Replace("***", "'" & Replace(CStr(cboCTY.SelectedItem), "'", "''") & "%'")
+                qry = CntrySQLNoSk.Replace("***", "'" & Replace(CStr(cboCTY.SelectedItem), "'", "''") & "%'")
             Else
-                qry = "select Ten,CallSign,Name,Addr1,Addr2,City,State,zip,Cntry from tenmaster where cntry like ***".Replace("***", "'" & Replace(CStr(cboCTY.SelectedItem), "'", "''") & "%'")
+                qry = CntrySQL.Replace("***", "'" & Replace(CStr(cboCTY.SelectedItem), "'", "''") & "%'")
             End If
 
         Else
