@@ -8,11 +8,7 @@ Public Class Form1
 
     Private modifieddate As String
     Private MemberCode As Integer
-    Private CardFile As String
-    Private CertFile As String
-    Private SigFile As String
 
-    Private FirstPass As Boolean = True
     Private missk As Boolean
     ''' <summary>
     ''' Setting the value also switches the silent-key label and the status colours, so
@@ -93,10 +89,6 @@ Public Class Form1
         ' The lookup menu is enabled, and the FCC database opened further down, only when that
         ' file exists.
         mnuCallsearch.Enabled = File.Exists(CSFILE)
-
-        CardFile = Application.StartupPath & "\CARD1.JPG"
-        CertFile = Application.StartupPath & "\MemberCert.JPG"
-        SigFile = Application.StartupPath & "\DefaultSignature.JPG"
 
         UserFolder = Workfolder
         ' The colour is stored as a single ARGB integer, the same form FormClosed writes.
@@ -195,8 +187,6 @@ Public Class Form1
     Private Function CheckForUpdate() As Boolean
 
         Dim Newupdate As Boolean = False
-        Dim Local(3) As Integer
-        Dim NetWork(3) As Integer
         Dim Curversion As System.Version
 
         Dim fileurl As String = "https://www.clubroster.example/download/DM/tenview.version"
@@ -674,12 +664,9 @@ Public Class Form1
     Private Function CheckUpdate() As Boolean
 
         Dim Newupdate As Boolean = False
-        Dim Local(3) As Integer
-        Dim NetWork(3) As Integer
 
         Dim fileurl As String = "https://www.clubroster.example/download/DM/tenmaster.version"
         Dim client As New WebClient
-        Dim strversionavailable = String.Empty
 
         Dim dtserver As DateTime
         Dim dtlocal As DateTime
