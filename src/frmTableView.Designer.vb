@@ -29,8 +29,8 @@ Partial Class frmTableView
         Me.edSearch = New System.Windows.Forms.TextBox()
         Me.cboCTY = New System.Windows.Forms.ComboBox()
         Me.lblCaption = New System.Windows.Forms.Label()
-        Me.Button4 = New System.Windows.Forms.Button()
-        Me.Button3 = New System.Windows.Forms.Button()
+        Me.btnClose = New System.Windows.Forms.Button()
+        Me.btnRefresh = New System.Windows.Forms.Button()
         Me.btnExport = New System.Windows.Forms.Button()
         Me.btnSearch = New System.Windows.Forms.Button()
         Me.cbSK = New System.Windows.Forms.CheckBox()
@@ -55,8 +55,8 @@ Partial Class frmTableView
         Me.GroupBox1.Controls.Add(Me.edSearch)
         Me.GroupBox1.Controls.Add(Me.cboCTY)
         Me.GroupBox1.Controls.Add(Me.lblCaption)
-        Me.GroupBox1.Controls.Add(Me.Button4)
-        Me.GroupBox1.Controls.Add(Me.Button3)
+        Me.GroupBox1.Controls.Add(Me.btnClose)
+        Me.GroupBox1.Controls.Add(Me.btnRefresh)
         Me.GroupBox1.Controls.Add(Me.btnExport)
         Me.GroupBox1.Controls.Add(Me.btnSearch)
         Me.GroupBox1.Controls.Add(Me.cbSK)
@@ -136,25 +136,25 @@ Partial Class frmTableView
         Me.lblCaption.TabIndex = 14
         Me.lblCaption.Text = "  "
         '
-        'Button4
+        'btnClose
         '
-        Me.Button4.AutoSize = True
-        Me.Button4.Location = New System.Drawing.Point(764, 97)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(75, 31)
-        Me.Button4.TabIndex = 12
-        Me.Button4.Text = "Dismiss"
-        Me.Button4.UseVisualStyleBackColor = True
+        Me.btnClose.AutoSize = True
+        Me.btnClose.Location = New System.Drawing.Point(764, 97)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(75, 31)
+        Me.btnClose.TabIndex = 12
+        Me.btnClose.Text = "Dismiss"
+        Me.btnClose.UseVisualStyleBackColor = True
         '
-        'Button3
+        'btnRefresh
         '
-        Me.Button3.AutoSize = True
-        Me.Button3.Location = New System.Drawing.Point(683, 97)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(75, 31)
-        Me.Button3.TabIndex = 11
-        Me.Button3.Text = "Refresh"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.btnRefresh.AutoSize = True
+        Me.btnRefresh.Location = New System.Drawing.Point(683, 97)
+        Me.btnRefresh.Name = "btnRefresh"
+        Me.btnRefresh.Size = New System.Drawing.Size(75, 31)
+        Me.btnRefresh.TabIndex = 11
+        Me.btnRefresh.Text = "Refresh"
+        Me.btnRefresh.UseVisualStyleBackColor = True
         '
         'btnExport
         '
@@ -323,8 +323,8 @@ Partial Class frmTableView
     Friend WithEvents lblRecords As System.Windows.Forms.Label
     Friend WithEvents cboCTY As System.Windows.Forms.ComboBox
     Friend WithEvents lblCaption As System.Windows.Forms.Label
-    Friend WithEvents Button4 As System.Windows.Forms.Button
-    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents btnClose As System.Windows.Forms.Button
+    Friend WithEvents btnRefresh As System.Windows.Forms.Button
     Friend WithEvents btnExport As System.Windows.Forms.Button
     Friend WithEvents btnSearch As System.Windows.Forms.Button
     Friend WithEvents dgv As System.Windows.Forms.DataGridView
