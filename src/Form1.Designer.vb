@@ -105,7 +105,7 @@ Partial Class Form1
         Me.Label2 = New System.Windows.Forms.Label()
         Me.edBrabeZa = New System.Windows.Forms.TextBox()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me.btnNoeDelete = New System.Windows.Forms.Button()
+        Me.btnNoteDelete = New System.Windows.Forms.Button()
         Me.btnNoteUpdate = New System.Windows.Forms.Button()
         Me.Memo1 = New System.Windows.Forms.TextBox()
         Me.LayoutUserNotes = New System.Windows.Forms.TableLayoutPanel()
@@ -1000,15 +1000,15 @@ Partial Class Form1
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "User Notes"
         '
-        'btnNoeDelete
+        'btnNoteDelete
         '
-        Me.btnNoeDelete.AutoSize = True
-        Me.btnNoeDelete.Location = New System.Drawing.Point(699, 46)
-        Me.btnNoeDelete.Name = "btnNoeDelete"
-        Me.btnNoeDelete.Size = New System.Drawing.Size(75, 31)
-        Me.btnNoeDelete.TabIndex = 2
-        Me.btnNoeDelete.Text = "Delete"
-        Me.btnNoeDelete.UseVisualStyleBackColor = True
+        Me.btnNoteDelete.AutoSize = True
+        Me.btnNoteDelete.Location = New System.Drawing.Point(699, 46)
+        Me.btnNoteDelete.Name = "btnNoteDelete"
+        Me.btnNoteDelete.Size = New System.Drawing.Size(75, 31)
+        Me.btnNoteDelete.TabIndex = 2
+        Me.btnNoteDelete.Text = "Delete"
+        Me.btnNoteDelete.UseVisualStyleBackColor = True
         '
         'btnNoteUpdate
         '
@@ -1039,7 +1039,7 @@ Partial Class Form1
         Me.LayoutUserNotes.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
         Me.LayoutUserNotes.Controls.Add(Me.btnNoteUpdate, 1, 0)
         Me.LayoutUserNotes.Controls.Add(Me.Memo1, 0, 0)
-        Me.LayoutUserNotes.Controls.Add(Me.btnNoeDelete, 1, 1)
+        Me.LayoutUserNotes.Controls.Add(Me.btnNoteDelete, 1, 1)
         Me.LayoutUserNotes.Dock = System.Windows.Forms.DockStyle.Top
         Me.LayoutUserNotes.Location = New System.Drawing.Point(3, 25)
         Me.LayoutUserNotes.Name = "LayoutUserNotes"
@@ -1236,7 +1236,7 @@ Partial Class Form1
     Friend WithEvents edAddress2 As TextBox
     Friend WithEvents edAddress1 As TextBox
     Friend WithEvents GroupBox1 As GroupBox
-    Friend WithEvents btnNoeDelete As Button
+    Friend WithEvents btnNoteDelete As Button
     Friend WithEvents btnNoteUpdate As Button
     Friend WithEvents Memo1 As TextBox
     Friend WithEvents Label23 As Label

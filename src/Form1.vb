@@ -783,7 +783,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub btnNoeDelete_Click(sender As Object, e As EventArgs) Handles btnNoeDelete.Click
+    Private Sub btnNoteDelete_Click(sender As Object, e As EventArgs) Handles btnNoteDelete.Click
         dbnotes.ExecuteNonQuery("delete from usernotes where ten=?", edBrabeZa.Text)
         Memo1.Text = ""
     End Sub

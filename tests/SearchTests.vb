@@ -104,7 +104,7 @@ Public Class SearchTests
             p.Search("1001")
             p.Form.Memo1.Text = "Delete me"
             p.Form.btnNoteUpdate.PerformClick()
-            p.Form.btnNoeDelete.PerformClick()
+            p.Form.btnNoteDelete.PerformClick()
             Assert.Equal("", p.Form.Memo1.Text)
             p.Search("1001")
             Assert.Equal("", p.Form.Memo1.Text)
